@@ -141,4 +141,20 @@ Partial Public Class frmConfigEmail
         Me.txtServidor.Visible = True
     End Sub
 
+    Private Sub frmConfigEmail_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim cuenta As DataTable = objConectar.LecturaBD("SELECT " & CONF_USUARIO_CORREO & ", " & CONF_CONTRASEÑA_CORREO & ", " & CONF_TIPO & " FROM " & tbConfiguracion)
+        If cuenta.Rows.Count > 0 Then
+            Me.txtUsuario.Text = cuenta.Rows(0)(CONF_USUARIO_CORREO).ToString
+            Me.txtContraseña.Text = cuenta.Rows(0)(CONF_CONTRASEÑA_CORREO).ToString
+            If CInt(cuenta.Rows(0)(CONF_TIPO)) = 1 Then Me.optPublico.Checked = True Else Me.optPrivado.Checked = True
+        End If
+
+        Dim servidores As DataTable = objConectar.LecturaBD("SELECT " & CONFS_SERVIDOR & " FROM " & tbConfiguracionServidor)
+        If servidores.Rows.Count > 0 Then Me.txtServidor.Text = servidores.Rows(0)(CONFS_SERVIDOR).ToString
+    End Sub
+
+    Private Sub txtUsuario_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.lblCorreo.Text = Me.txtUsuario.Text
+    End Sub
+
 End Class

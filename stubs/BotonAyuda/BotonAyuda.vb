@@ -1,0 +1,16 @@
+' Stand-in for the maker's help button: a click opens the page WebAyuda with the system's browser.
+Public Class BotonAyuda
+    Inherits System.Windows.Forms.Button
+
+    Public Property WebAyuda As String
+
+    Public Sub New()
+        Text = "?"
+    End Sub
+
+    Protected Overrides Sub OnClick(ByVal e As EventArgs)
+        MyBase.OnClick(e)
+        Process.Start(WebAyuda)
+    End Sub
+
+End Class
