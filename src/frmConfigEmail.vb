@@ -109,7 +109,7 @@ Partial Public Class frmConfigEmail
 
         If Idioma = "SeleccionarIdioma" Then aux = "Instrucciones-Googl"
 
-        Rede.AbrirAyuda(aux, Application.StartupPath & "FicheroAyudaEmail") 'cuando html
+        Rede.AbrirAyuda(aux, IO.Path.Combine(Application.StartupPath, "FicheroAyudaEmail")) 'cuando html
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

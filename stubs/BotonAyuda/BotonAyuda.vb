@@ -1,4 +1,5 @@
-' Stand-in for the maker's help button: a click opens the page WebAyuda with the system's browser.
+' Stand-in for the maker's help button: a click opens the page WebAyuda with the system's browser
+' (through xdg-open: Mono's shell execute does not open addresses).
 Public Class BotonAyuda
     Inherits System.Windows.Forms.Button
 
@@ -10,7 +11,7 @@ Public Class BotonAyuda
 
     Protected Overrides Sub OnClick(ByVal e As EventArgs)
         MyBase.OnClick(e)
-        Process.Start(WebAyuda)
+        Process.Start("xdg-open", """" & WebAyuda & """")
     End Sub
 
 End Class

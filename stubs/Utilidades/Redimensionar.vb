@@ -14,11 +14,12 @@ Public Class Redimensionar
         formulario.Scale(factor)
     End Sub
 
-    ' Opens the html help file ruta, at its section pagina when one is given, with the system's browser.
+    ' Opens the html help file ruta, at its section pagina when one is given, with the system's browser
+    ' (through xdg-open: Mono's shell execute does not open addresses).
     Public Sub AbrirAyuda(ByVal pagina As String, ByVal ruta As String)
         Dim direccion As String = New Uri(ruta & ".html").AbsoluteUri
         If pagina <> "" Then direccion &= "#" & pagina
-        Process.Start(direccion)
+        Process.Start("xdg-open", """" & direccion & """")
     End Sub
 
 End Class
