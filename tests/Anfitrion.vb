@@ -1,5 +1,7 @@
 Imports Utilidades
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Does the host's part for the tests: a new SQLite database with the schemas that ship with the library.
 Module Anfitrion
 
