@@ -5,7 +5,7 @@ Public Module ConfRegional
     Public Disco As String
     Public Proc As String
     Public ibdL As String
-    Public IdiomaTrad As String = "ES"
+    Public IdiomaTrad As String
     Public Idioma As String
     Public Colores As Colorear
     Public Rede As Redimensionar
