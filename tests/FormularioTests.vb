@@ -25,9 +25,6 @@ Public Class FormularioTests
         NuevaBase()
         Using formulario = Abrir()
             formulario.Button2.PerformClick()
-            Assert.True(formulario.frAdvertencias.Visible)
-            Assert.False(formulario.Button1.Visible)
-
             formulario.cmdSalir.PerformClick()
             Assert.False(formulario.frAdvertencias.Visible)
             Assert.True(formulario.Button1.Visible)
@@ -40,10 +37,12 @@ Public Class FormularioTests
     End Sub
 
     <Fact>
-    Public Sub AceptarCondicionesDevuelveGuardar()
+    Public Sub AdvertenciasOcultanGuardarYAceptarLasLoDevuelve()
         NuevaBase()
         Using formulario = Abrir()
             formulario.Button2.PerformClick()
+            Assert.True(formulario.frAdvertencias.Visible)
+            Assert.False(formulario.Button1.Visible)
             formulario.chkCondiciones.Checked = True
             Assert.True(formulario.Button1.Visible)
         End Using

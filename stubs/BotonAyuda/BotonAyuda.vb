@@ -5,10 +5,6 @@ Public Class BotonAyuda
 
     Public Property WebAyuda As String
 
-    Public Sub New()
-        Text = "?"
-    End Sub
-
     Protected Overrides Sub OnClick(ByVal e As EventArgs)
         MyBase.OnClick(e)
         Process.Start("xdg-open", """" & WebAyuda & """")

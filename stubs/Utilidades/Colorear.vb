@@ -1,7 +1,7 @@
 ' Stand-in for the maker's utilities library: the text colour saved for each form.
 Public Class Colorear
 
-    Private colorLetra As Color = Color.Empty
+    Private colorLetra As Color
 
     Public Sub New(ByVal _conexion As IDbConnection, ByVal _disco As String, ByVal _proc As String, ByVal nombre As String)
         Dim tabla As DataTable = New ConexionBD(_conexion).LecturaBD("SELECT COLOR_LETRA FROM tbColores WHERE FORMULARIO = ?", nombre)
