@@ -57,7 +57,7 @@ Partial Public Class frmConfigEmail
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        If Me.txtUsuario.Text.Length > 0 And Me.txtContraseña.Text.Length > 0 And Me.txtServidor.Text.Length > 0 Then
+        If Me.txtUsuario.Text.Length > 0 And Me.txtContraseña.Text.Length > 0 And (Me.txtServidor.Text.Length > 0 Or Me.optPublico.Checked) Then
             Dim esOutlook As Boolean = Me.optPublico.Checked
 
 

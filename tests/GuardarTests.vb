@@ -24,9 +24,10 @@ Public Class GuardarTests
     End Sub
 
     <Fact>
-    Public Sub ConUnCampoVacioNoGrabaNiCierra()
+    Public Sub ConUnCampoVacioNoGrabaNiCierraSalvoElServidorSiEsServidor()
         Dim base = NuevaBase()
         Using formulario = Abrir()
+            formulario.optPrivado.Checked = True
             Dim campos = {formulario.txtUsuario, formulario.txtContraseña, formulario.txtServidor}
             For Each vacio In campos
                 For Each campo In campos
@@ -35,9 +36,15 @@ Public Class GuardarTests
                 formulario.Button1.PerformClick()
                 Assert.True(formulario.Visible)
             Next
+            Assert.Equal(0, base.LecturaBD("SELECT * FROM tbConfiguracion").Rows.Count)
+            Assert.Equal(0, base.LecturaBD("SELECT * FROM tbConfiguracionServidor").Rows.Count)
+
+            ' Servidor hides the server field, so it is not asked for.
+            formulario.optPublico.Checked = True
+            formulario.Button1.PerformClick()
+            Assert.False(formulario.Visible)
         End Using
-        Assert.Equal(0, base.LecturaBD("SELECT * FROM tbConfiguracion").Rows.Count)
-        Assert.Equal(0, base.LecturaBD("SELECT * FROM tbConfiguracionServidor").Rows.Count)
+        Assert.Equal(1, base.LecturaBD("SELECT * FROM tbConfiguracion WHERE CONF_TIPO = 1").Rows.Count)
     End Sub
 
 End Class
