@@ -61,8 +61,8 @@ Partial Public Class frmConfigEmail
             Dim esOutlook As Boolean = Me.optPublico.Checked
 
 
-            Dim resBorrar As Integer = objConectar.GrabacionBD("DELETE FROM " & tbConfiguracion)
-            Dim resInsertar As Integer = objConectar.GrabacionBD("INSERT INTO " & _
+            objConectar.GrabacionBD("DELETE FROM " & tbConfiguracion)
+            objConectar.GrabacionBD("INSERT INTO " & _
                         tbConfiguracion & " (" & _
                             CONF_USUARIO_CORREO & ", " & _
                             CONF_CONTRASEÑA_CORREO & ", " & _
@@ -77,8 +77,8 @@ Partial Public Class frmConfigEmail
             contraseñaDeCorreo = Me.txtContraseña.Text
 
             'GRABACIÓN SERVIDOR SMTP
-            Dim resBorrarServidor As Integer = objConectar.GrabacionBD("DELETE FROM " & tbConfiguracionServidor)
-            Dim resInsertarServidor As Integer = objConectar.GrabacionBD("INSERT INTO " & tbConfiguracionServidor & _
+            objConectar.GrabacionBD("DELETE FROM " & tbConfiguracionServidor)
+            objConectar.GrabacionBD("INSERT INTO " & tbConfiguracionServidor & _
                                                              "(" & CONFS_SERVIDOR & ") VALUES ('" & Replace(Me.txtServidor.Text, "'", "''") & "')")
 
             servidorEnviarCorreos = Me.txtServidor.Text
