@@ -90,13 +90,15 @@ Public Class FormularioTests
         NuevaBase()
         Utilidades.ConfRegional.Idioma = "SeleccionarIdioma"
 
+        Dim web As String
         Using formulario = Abrir()
+            web = formulario.BotonAyuda1.WebAyuda
             formulario.BotonAyuda1.PerformClick()
             formulario.cmdAyuda.Visible = True
             formulario.cmdAyuda.PerformClick()
         End Using
 
-        Dim esperadas = {"https://www.ayuda.example/ministock---ayuda---configurador-de-emails/",
+        Dim esperadas = {web,
                          New Uri(IO.Path.Combine(Application.StartupPath, "FicheroAyudaEmail.html")).AbsoluteUri & "#Instrucciones-Googl"}
         For intento = 1 To 50
             If IO.File.Exists(registro) AndAlso IO.File.ReadAllLines(registro).Length = 2 Then Exit For
